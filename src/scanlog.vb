@@ -1,0 +1,118 @@
+Imports System.IO
+
+
+''' <summary>
+''' Lists detection logs from the LANDEZA\Log folder. Each log file's name holds the original file
+''' path, with "\" written as [92] and "/" as [SLASH].
+''' </summary>
+Public Class Scanlog
+    ''' <summary>
+    ''' Set by a filtered search so that a running showall loop stops at its next item.
+    ''' </summary>
+    Private nuker As Boolean = False
+    Private Sub cheatengine(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Places this form 25 px below the main form's top, overlapping its right edge by 3 px.
+        Me.Top = main.Top + 25
+        Me.Left = main.Left + main.Width - 3
+    End Sub
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        nuker = True
+
+        ListView1.Items.Clear()
+        Dim getSearchtext As String = String.Empty
+        Dim iurl As New DirectoryScanner
+        Dim dets As New SystemHelper
+        ' Matches log names ending in the typed text, so "abc" becomes "*abc.cks". An empty box
+        ' gives "*.cks".
+        iurl.FindFiles(New IO.DirectoryInfo(Application.StartupPath & "\LANDEZA\Log\"), "*" & TextBox1.Text & ".cks", Nothing)
+        ProgressBar1.Maximum = iurl.myBrowsColle.Count
+        ProgressBar1.Value = 0
+        Dim items As String
+        For Each file As System.IO.FileInfo In iurl.myBrowsColle
+            ProgressBar1.Value = ProgressBar1.Value + 1
+            System.Windows.Forms.Application.DoEvents()
+            ' Only the first 10 matches get rows, but the progress bar still counts every file.
+            If ListView1.Items.Count < 10 Then
+                items = dets.ComputeFileHash(file.FullName)
+                Dim oriitem As String = dets.QueryFirstValue(dets.ComputeFileHash(file.FullName))
+
+                ListView1.Items.Add(oriitem)
+
+
+                getSearchtext = System.IO.Path.GetFileNameWithoutExtension(file.FullName)
+                ' Reverses the quarantine naming, so "C:[92]x.exe" becomes "C:\x.exe".
+                getSearchtext = getSearchtext.Replace("[92]", "\")
+                getSearchtext = getSearchtext.Replace("[SLASH]", "/")
+                ' Filtered rows get no size column, unlike showall.
+                ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(getSearchtext)
+
+
+            End If
+        Next file
+    End Sub
+
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        showall()
+    End Sub
+    Sub showall()
+        nuker = False
+        ListView1.Items.Clear()
+        Dim getSearchtext As String
+        Dim iurl As New DirectoryScanner
+        Dim dets As New SystemHelper
+        iurl.FindFiles(New IO.DirectoryInfo(Application.StartupPath & "\LANDEZA\Log\"), ".cks", Nothing)
+        ProgressBar1.Value = 0
+        ProgressBar1.Maximum = iurl.myBrowsColle.Count
+        Dim items As String
+        For Each file As System.IO.FileInfo In iurl.myBrowsColle
+            ' DoEvents can run Button2_Click in the middle of this loop. That handler clears and
+            ' refills the list, so this loop stops rather than adding to its rows.
+            If nuker = True Then
+
+
+                Return
+            End If
+
+            ProgressBar1.Value = ProgressBar1.Value + 1
+            System.Windows.Forms.Application.DoEvents()
+            items = dets.ComputeFileHash(file.FullName)
+            Dim oriitem As String = dets.QueryFirstValue(dets.ComputeFileHash(file.FullName))
+
+            ListView1.Items.Add(oriitem)
+
+            getSearchtext = System.IO.Path.GetFileNameWithoutExtension(file.FullName)
+            getSearchtext = getSearchtext.Replace("[92]", "\")
+            getSearchtext = getSearchtext.Replace("[SLASH]", "/")
+            ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(getSearchtext)
+            ' This is the size of the .cks log file, not of the quarantined file.
+            ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(FileLen(file.FullName))
+        Next file
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        ' Any error here, including one from a failed copy, moves on to the next statement without
+        ' a message.
+        On Error Resume Next
+        Dim selectedindex As Integer
+        Dim itemindex As Integer = ListView1.SelectedIndices(0)
+        selectedindex = itemindex.ToString()
+        Dim msglol As Microsoft.VisualBasic.MsgBoxResult
+        msglol = MsgBox(Global.WindowsApplication1.My.Resources.Resources.Sure & ListView1.Items(selectedindex).Text & "?", vbYesNo, Global.WindowsApplication1.My.Resources.Resources.Unquarantine)
+        If msglol = vbYes Then
+            ' Restores only when nothing sits at the original path and its folder still exists.
+            If File.Exists(ListView1.Items(selectedindex).SubItems(1).Text) = False And Directory.Exists(Path.GetDirectoryName(ListView1.Items(selectedindex).SubItems(1).Text)) = True Then
+
+
+                Dim ses As String = String.Empty
+                ses = ListView1.Items(selectedindex).SubItems(1).Text
+                ' Must match the encoding in VirusFound.threatProcess, or the .cke name will not
+                ' resolve.
+                ses = ses.Replace("\", "[92]")
+                ses = ses.Replace("/", "[SLASH]")
+                File.Copy(Application.StartupPath & "\LANDEZA\Quarantine\" & ses & ".cke", ListView1.Items(selectedindex).SubItems(1).Text)
+            Else
+                MsgBox(Global.WindowsApplication1.My.Resources.Resources.Unable2unquaran, MsgBoxStyle.OkOnly, Global.WindowsApplication1.My.Resources.Resources.error)
+            End If
+        End If
+    End Sub
+End Class
