@@ -29,6 +29,38 @@ Public NotInheritable Class DirectoryScanner
 
 #End Region
 
+#Region "Public Properties"
+
+    ''' <summary>
+    ''' The files that FindFiles has found.
+    ''' </summary>
+    Public ReadOnly Property myBrowsColle() As ArrayList
+        Get
+            Return _files
+        End Get
+    End Property
+
+#End Region
+
+#Region "Public Instance Methods"
+
+    ''' <summary>
+    ''' Adds every file of the folder and its subfolders whose name matches "*" &amp; pattern.
+    ''' When status isn't Nothing, it shows the folder being searched.
+    ''' </summary>
+    Public Sub FindFiles(ByVal directory As DirectoryInfo, ByVal pattern As String, ByVal status As Label)
+        If status IsNot Nothing Then
+            status.Text = directory.FullName
+            Application.DoEvents()
+        End If
+        _files.AddRange(directory.GetFiles("*" & pattern))
+        For Each subDirectory As DirectoryInfo In directory.GetDirectories()
+            FindFiles(subDirectory, pattern, status)
+        Next
+    End Sub
+
+#End Region
+
 #Region "Private Instance Fields"
 
     Private _directoryInfo As DirectoryInfo

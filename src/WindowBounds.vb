@@ -7,6 +7,28 @@ Public NotInheritable Class WindowBounds
 
 #End Region
 
+#Region "Public Properties"
+
+    ''' <summary>
+    ''' The bottom of the primary screen's working area.
+    ''' </summary>
+    Public ReadOnly Property AreaBottom() As Integer
+        Get
+            Return Screen.PrimaryScreen.WorkingArea.Bottom
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The right edge of the primary screen's working area.
+    ''' </summary>
+    Public ReadOnly Property AreaRight() As Integer
+        Get
+            Return Screen.PrimaryScreen.WorkingArea.Right
+        End Get
+    End Property
+
+#End Region
+
 #Region "Private Instance Fields"
 
     Private SA4 As WindowsApplication1.SA4
