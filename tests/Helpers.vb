@@ -23,22 +23,24 @@ Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Answers the next modal message boxes in turn; the list gets the text of each one answered.
+    ''' Clicks, answering the modal message boxes that the click opens in turn, any past the
+    ''' given answers with the last; gives the text of each box answered.
     ''' </summary>
-    Function Answer(ByVal ParamArray results() As DialogResult) As List(Of String)
+    Function Answer(ByVal button As Button, ByVal ParamArray results() As DialogResult) As List(Of String)
         Dim answered As New List(Of String)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Modal AndAlso answered.Count < results.Length Then
-                                           answered.Add(f.Text)
-                                           f.DialogResult = results(answered.Count - 1)
-                                           Exit For
-                                       End If
-                                   Next
-                                   If answered.Count = results.Length Then timer.Dispose()
-                               End Sub
-        timer.Start()
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms
+                                           If f.Modal Then
+                                               answered.Add(f.Text)
+                                               f.DialogResult = results(Math.Min(answered.Count, results.Length) - 1)
+                                               Exit For
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            button.PerformClick()
+        End Using
         Return answered
     End Function
 
@@ -71,13 +73,13 @@ Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Shows main and scans the folder, as the user does after Start.
+    ''' Shows main and scans the folder, as the user does after Start; gives the text of each message box.
     ''' </summary>
-    Sub Scan(ByVal folder As String)
+    Function Scan(ByVal folder As String) As List(Of String)
         ResetForms()
         MyProject.Forms.main.Show()
         MyProject.Forms.main.TextBox1.Text = folder
-        MyProject.Forms.main.Button1.PerformClick()
-    End Sub
+        Return Answer(MyProject.Forms.main.Button1, DialogResult.OK)
+    End Function
 
 End Module
