@@ -1,12 +1,15 @@
 Public Class StartTests
 
     <Fact>
-    Public Sub StartShowsMainAndHidesWelcome()
+    Public Sub StartShowsMainAndClosingMainEnds()
         ResetForms()
-        MyProject.Forms.WELCOME.Show()
-        MyProject.Forms.WELCOME.Button1.PerformClick()
+        Dim welcome As WELCOME = MyProject.Forms.WELCOME
+        welcome.Show()
+        welcome.Button1.PerformClick()
         Assert.True(MyProject.Forms.main.Visible)
-        Assert.False(MyProject.Forms.WELCOME.Visible)
+        Assert.False(welcome.Visible)
+        MyProject.Forms.main.Close()
+        Assert.True(welcome.IsDisposed)
     End Sub
 
 End Class
