@@ -3,7 +3,7 @@ Public NotInheritable Class EmptyHolder
 #Region "Public Constructors"
 
     ''' <summary>
-    ''' Declares no members, so instances carry no data.
+    ''' Declares no fields, so instances carry no data.
     ''' </summary>
     Public Sub New()
     End Sub

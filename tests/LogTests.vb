@@ -8,7 +8,8 @@ Public Class LogTests
     End Function
 
     ''' <summary>
-    ''' Scans a new folder holding one detected file and answers it with the pop-up's label.
+    ''' Scans a new folder holding two detected files and answers the first with the pop-up's label;
+    ''' the second must then show.
     ''' </summary>
     Private Function Handle(ByVal choice As Integer) As String
         Dim folder As String = NewFolder("a.exe", "b.exe")
