@@ -19,7 +19,7 @@ Public NotInheritable Class EmptyHolder
     Public Sub quarantinespy(ByVal location As String)
         Dim helper As New SystemHelper
         helper.KillProcessesByPath(IO.Path.GetFileNameWithoutExtension(location), location)
-        IO.File.Copy(location, Application.StartupPath & "\LANDEZA\Log\" & location.Replace("\", "[92]").Replace("/", "[SLASH]") & ".cks", True)
+        IO.File.Copy(location, Application.StartupPath & "\LANDEZA\Log\" & location.Replace("\", "[92]").Replace("/", "[SLASH]").Replace(":", "[58]") & ".cks", True)
     End Sub
 
 #End Region

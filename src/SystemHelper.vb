@@ -52,7 +52,7 @@ Public NotInheritable Class SystemHelper
     End Function
 
     Public Function QueryFirstValue(ByVal txtName As String) As String
-        Dim connection As OleDb.OleDbConnection = New OleDb.OleDbConnection( _
+        Using connection As OleDb.OleDbConnection = New OleDb.OleDbConnection( _
         "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=database.mdb;Persist Security Info=True")
         connection.Open()
         Dim command As OleDb.OleDbCommand = New OleDb.OleDbCommand("SELECT * FROM newmember WHERE username=?", connection)
@@ -71,7 +71,7 @@ Public NotInheritable Class SystemHelper
         Else
             Return String.Empty
         End If
-
+        End Using
 
     End Function
 
@@ -79,10 +79,14 @@ Public NotInheritable Class SystemHelper
     Public Sub KillProcessesByPath(ByVal processName As String, ByVal mainModuleName As String)
         ' Names match without the extension; the path compare ignores case by upper-casing both
         ' sides.
+        ' A process whose main module can't be read, or that can't be stopped, is skipped.
         For Each p As Process In Process.GetProcessesByName(processName)
-            If p.MainModule.FileName.ToString.ToUpper = mainModuleName.ToString.ToUpper Then
-                p.Kill()
-            End If
+            Try
+                If p.MainModule.FileName.ToString.ToUpper = mainModuleName.ToString.ToUpper Then
+                    p.Kill()
+                End If
+            Catch ex As System.ComponentModel.Win32Exception
+            End Try
         Next
     End Sub
 

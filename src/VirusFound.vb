@@ -73,9 +73,10 @@ Public Class VirusFound
 
       originallocation = location
 
-      ' "C:\a\b.exe" becomes "C:[92]a[92]b.exe". Scanlog's restore rebuilds this same name.
+      ' "C:\a\b.exe" becomes "C[58][92]a[92]b.exe". Scanlog's restore rebuilds this same name.
       originallocation = originallocation.Replace("\", "[92]")
       originallocation = originallocation.Replace("/", "[SLASH]")
+      originallocation = originallocation.Replace(":", "[58]")
       quarantine1.quarantinespy(location)
 
       ' This blocks the UI thread for half a second before the file is moved or deleted.

@@ -3,7 +3,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Lists detection logs from the LANDEZA\Log folder. Each log file's name holds the original file
-''' path, with "\" written as [92] and "/" as [SLASH].
+''' path, with "\" written as [92], "/" as [SLASH] and ":" as [58].
 ''' </summary>
 Public Class Scanlog
     ''' <summary>
@@ -40,9 +40,10 @@ Public Class Scanlog
 
 
                 getSearchtext = System.IO.Path.GetFileNameWithoutExtension(file.FullName)
-                ' Reverses the quarantine naming, so "C:[92]x.exe" becomes "C:\x.exe".
+                ' Reverses the quarantine naming, so "C[58][92]x.exe" becomes "C:\x.exe".
                 getSearchtext = getSearchtext.Replace("[92]", "\")
                 getSearchtext = getSearchtext.Replace("[SLASH]", "/")
+                getSearchtext = getSearchtext.Replace("[58]", ":")
                 ' Filtered rows get no size column, unlike showall.
                 ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(getSearchtext)
 
@@ -83,6 +84,7 @@ Public Class Scanlog
             getSearchtext = System.IO.Path.GetFileNameWithoutExtension(file.FullName)
             getSearchtext = getSearchtext.Replace("[92]", "\")
             getSearchtext = getSearchtext.Replace("[SLASH]", "/")
+            getSearchtext = getSearchtext.Replace("[58]", ":")
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(getSearchtext)
             ' This is the size of the .cks log file, not of the quarantined file.
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(FileLen(file.FullName))
@@ -90,9 +92,9 @@ Public Class Scanlog
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        ' Any error here, including one from a failed copy, moves on to the next statement without
-        ' a message.
+        ' Any error here moves on to the next statement; a failed copy shows its message.
         On Error Resume Next
+        If ListView1.SelectedIndices.Count = 0 Then Exit Sub
         Dim selectedindex As Integer
         Dim itemindex As Integer = ListView1.SelectedIndices(0)
         selectedindex = itemindex.ToString()
@@ -109,7 +111,10 @@ Public Class Scanlog
                 ' resolve.
                 ses = ses.Replace("\", "[92]")
                 ses = ses.Replace("/", "[SLASH]")
+                ses = ses.Replace(":", "[58]")
+                Err.Clear()
                 File.Copy(Application.StartupPath & "\LANDEZA\Quarantine\" & ses & ".cke", ListView1.Items(selectedindex).SubItems(1).Text)
+                If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OkOnly, Global.WindowsApplication1.My.Resources.Resources.error)
             Else
                 MsgBox(Global.WindowsApplication1.My.Resources.Resources.Unable2unquaran, MsgBoxStyle.OkOnly, Global.WindowsApplication1.My.Resources.Resources.error)
             End If

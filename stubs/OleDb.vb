@@ -6,6 +6,7 @@ Imports Mono.Data.Sqlite
 Namespace OleDb
 
     Public NotInheritable Class OleDbConnection
+        Implements IDisposable
 
         Friend ReadOnly Connection As SqliteConnection
 
@@ -24,6 +25,10 @@ Namespace OleDb
 
         Public Sub Close()
             Connection.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Connection.Dispose()
         End Sub
 
     End Class

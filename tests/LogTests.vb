@@ -115,4 +115,22 @@ Public Class LogTests
         Assert.Equal("new", IO.File.ReadAllText(file))
     End Sub
 
+    <Fact>
+    Public Sub UnquarantineTellsWhenTheCopyFails()
+        Dim file As String = Handle(4)
+        IO.File.Delete(Kept(file, "Quarantine", ".cke"))
+        Dim logs As Scanlog = OpenLogs()
+        ShowAll(logs, file).Selected = True
+        Assert.Equal(2, Answer(logs.Button1, DialogResult.Yes, DialogResult.OK).Count)
+        Assert.False(IO.File.Exists(file))
+    End Sub
+
+    <Fact>
+    Public Sub UnquarantineAsksNothingWithoutASelection()
+        Dim file As String = Handle(4)
+        Dim logs As Scanlog = OpenLogs()
+        ShowAll(logs, file)
+        Assert.Empty(Answer(logs.Button1, DialogResult.Yes))
+    End Sub
+
 End Class
