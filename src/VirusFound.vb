@@ -67,7 +67,7 @@ Public Class VirusFound
   ''' </summary>
   Private Sub threatProcess(ByVal location As String, ByVal Quarantine As Boolean)
     Dim originallocation As String
-    Dim quarantine1 As New EmptyHolder
+    Dim quarantineHelper As New QuarantineHelper
     originallocation = String.Empty
     If Quarantine = True Then
 
@@ -77,7 +77,7 @@ Public Class VirusFound
       originallocation = originallocation.Replace("\", "[92]")
       originallocation = originallocation.Replace("/", "[SLASH]")
       originallocation = originallocation.Replace(":", "[58]")
-      quarantine1.quarantinespy(location)
+      quarantineHelper.quarantinespy(location)
 
       ' This blocks the UI thread for half a second before the file is moved or deleted.
       Threading.Thread.Sleep(500)
@@ -90,7 +90,7 @@ Public Class VirusFound
       End If
     Else
 
-      quarantine1.quarantinespy(location)
+      quarantineHelper.quarantinespy(location)
       Threading.Thread.Sleep(500)
       File.Delete(location)
     End If

@@ -1,4 +1,4 @@
-Public NotInheritable Class EmptyHolder
+Public NotInheritable Class QuarantineHelper
 
 #Region "Public Constructors"
 
