@@ -66,24 +66,23 @@ Public Class VirusFound
   ''' file is deleted.
   ''' </summary>
   Private Sub threatProcess(ByVal location As String, ByVal Quarantine As Boolean)
-    Dim originallocation As String
+    Dim quarantineName As String
     Dim quarantineHelper As New QuarantineHelper
-    originallocation = String.Empty
     If Quarantine = True Then
 
-      originallocation = location
+      quarantineName = location
 
       ' "C:\a\b.exe" becomes "C[58][92]a[92]b.exe". Scanlog's restore rebuilds this same name.
-      originallocation = originallocation.Replace("\", "[92]")
-      originallocation = originallocation.Replace("/", "[SLASH]")
-      originallocation = originallocation.Replace(":", "[58]")
+      quarantineName = quarantineName.Replace("\", "[92]")
+      quarantineName = quarantineName.Replace("/", "[SLASH]")
+      quarantineName = quarantineName.Replace(":", "[58]")
       quarantineHelper.quarantinespy(location)
 
       ' This blocks the UI thread for half a second before the file is moved or deleted.
       Threading.Thread.Sleep(500)
 
-      If File.Exists(Application.StartupPath + "\LANDEZA\Quarantine\" & originallocation & ".cke") = False Then
-        File.Move(location, Application.StartupPath + "\LANDEZA\Quarantine\" & originallocation & ".cke")
+      If File.Exists(Application.StartupPath + "\LANDEZA\Quarantine\" & quarantineName & ".cke") = False Then
+        File.Move(location, Application.StartupPath + "\LANDEZA\Quarantine\" & quarantineName & ".cke")
 
       Else
         File.Delete(location)
