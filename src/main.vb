@@ -22,16 +22,16 @@ Public Class main
             MsgBox(Global.WindowsApplication1.My.Resources.Resources.Nofolder, MsgBoxStyle.OkOnly, Global.WindowsApplication1.My.Resources.Resources.error)
             Return
         End If
-        Dim iurl As New DirectoryScanner
-        Dim dets As New SystemHelper
+        Dim scanner As New DirectoryScanner
+        Dim helper As New SystemHelper
         Dim found As Integer = 0
         ' An empty pattern becomes "*", which every file matches.
-        iurl.FindFiles(New IO.DirectoryInfo(TextBox1.Text), String.Empty, Label1)
-        For Each file As System.IO.FileInfo In iurl.myBrowsColle
+        scanner.FindFiles(New IO.DirectoryInfo(TextBox1.Text), String.Empty, Label1)
+        For Each file As System.IO.FileInfo In scanner.myBrowsColle
             Dim threat As New ScanResult
             threat.Path = file.FullName
-            threat.Hash = dets.ComputeFileHash(file.FullName)
-            threat.Name = dets.QueryFirstValue(threat.Hash)
+            threat.Hash = helper.ComputeFileHash(file.FullName)
+            threat.Name = helper.QueryFirstValue(threat.Hash)
             If threat.Name <> String.Empty Then
                 threats.Enqueue(threat)
                 found = found + 1
