@@ -34,7 +34,7 @@ Public NotInheritable Class DirectoryScanner
     ''' <summary>
     ''' The files that FindFiles has found.
     ''' </summary>
-    Public ReadOnly Property myBrowsColle() As ArrayList
+    Public ReadOnly Property Files() As ArrayList
         Get
             Return _files
         End Get

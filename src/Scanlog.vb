@@ -25,9 +25,9 @@ Public Class Scanlog
         ' Matches log names ending in the typed text, so "abc" becomes "*abc.cks". An empty box
         ' gives "*.cks".
         scanner.FindFiles(New IO.DirectoryInfo(Application.StartupPath & "\LANDEZA\Log\"), "*" & TextBox1.Text & ".cks", Nothing)
-        ProgressBar1.Maximum = scanner.myBrowsColle.Count
+        ProgressBar1.Maximum = scanner.Files.Count
         ProgressBar1.Value = 0
-        For Each file As System.IO.FileInfo In scanner.myBrowsColle
+        For Each file As System.IO.FileInfo In scanner.Files
             ProgressBar1.Value = ProgressBar1.Value + 1
             System.Windows.Forms.Application.DoEvents()
             ' Only the first 10 matches get rows, but the progress bar still counts every file.
@@ -61,8 +61,8 @@ Public Class Scanlog
         Dim helper As New SystemHelper
         scanner.FindFiles(New IO.DirectoryInfo(Application.StartupPath & "\LANDEZA\Log\"), ".cks", Nothing)
         ProgressBar1.Value = 0
-        ProgressBar1.Maximum = scanner.myBrowsColle.Count
-        For Each file As System.IO.FileInfo In scanner.myBrowsColle
+        ProgressBar1.Maximum = scanner.Files.Count
+        For Each file As System.IO.FileInfo In scanner.Files
             ' DoEvents can run Button2_Click in the middle of this loop. That handler clears and
             ' refills the list, so this loop stops rather than adding to its rows.
             If stopShowAll = True Then

@@ -27,7 +27,7 @@ Public Class main
         Dim found As Integer = 0
         ' An empty pattern becomes "*", which every file matches.
         scanner.FindFiles(New IO.DirectoryInfo(TextBox1.Text), String.Empty, Label1)
-        For Each file As System.IO.FileInfo In scanner.myBrowsColle
+        For Each file As System.IO.FileInfo In scanner.Files
             Dim threat As New ScanResult
             threat.Path = file.FullName
             threat.Hash = helper.ComputeFileHash(file.FullName)

@@ -25,10 +25,10 @@ Public Class ScanTests
         Dim folder As String = NewFolder("x.cks", Path.Combine("sub", "y-abc.cks"), "z.cke")
         Dim all As New DirectoryScanner
         all.FindFiles(New DirectoryInfo(folder), ".cks", Nothing)
-        Assert.Equal(2, all.myBrowsColle.Count)
+        Assert.Equal(2, all.Files.Count)
         Dim search As New DirectoryScanner
         search.FindFiles(New DirectoryInfo(folder), "*abc.cks", Nothing)
-        Assert.Equal("y-abc.cks", Assert.Single(search.myBrowsColle.ToArray()).Name)
+        Assert.Equal("y-abc.cks", Assert.Single(search.Files.ToArray()).Name)
     End Sub
 
 End Class
