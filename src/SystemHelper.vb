@@ -51,13 +51,13 @@ Public NotInheritable Class SystemHelper
 
     End Function
 
-    Public Function QueryFirstValue(ByVal txtName As String) As String
+    Public Function QueryFirstValue(ByVal hash As String) As String
         Using connection As OleDb.OleDbConnection = New OleDb.OleDbConnection( _
         "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=database.mdb;Persist Security Info=True")
         connection.Open()
         Dim command As OleDb.OleDbCommand = New OleDb.OleDbCommand("SELECT * FROM newmember WHERE username=?", connection)
-        ' The name is lower-cased before matching.
-        command.Parameters.AddWithValue("@username", If(LCase(txtName), String.Empty))
+        ' The hash is lower-cased before matching.
+        command.Parameters.AddWithValue("@username", If(LCase(hash), String.Empty))
         Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(command)
         Dim ds As DataSet = New DataSet
         da.Fill(ds)
@@ -82,7 +82,7 @@ Public NotInheritable Class SystemHelper
         ' A process whose main module can't be read, or that can't be stopped, is skipped.
         For Each p As Process In Process.GetProcessesByName(processName)
             Try
-                If p.MainModule.FileName.ToString.ToUpper = mainModuleName.ToString.ToUpper Then
+                If p.MainModule.FileName.ToUpper = mainModuleName.ToUpper Then
                     p.Kill()
                 End If
             Catch ex As System.ComponentModel.Win32Exception
