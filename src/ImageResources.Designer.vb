@@ -171,7 +171,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap17() As System.Drawing.Bitmap
+    Friend Function GetDeleteHover() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject(StringResolver.DecodeString(289752095), resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -235,7 +235,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap25() As System.Drawing.Bitmap
+    Friend Function GetIgnoreHover() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject(StringResolver.DecodeString(289752990), resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -275,7 +275,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap30() As System.Drawing.Bitmap
+    Friend Function GetQuarantineHover() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject(StringResolver.DecodeString(289752933), resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -347,7 +347,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap39() As System.Drawing.Bitmap
+    Friend Function GetScanlogBackground() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject(StringResolver.DecodeString(289752743), resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -483,7 +483,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap56() As System.Drawing.Bitmap
+    Friend Function GetVirusFoundBackground() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject(StringResolver.DecodeString(289753464), resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function

@@ -109,7 +109,7 @@ Partial Class Scanlog
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Blue
-        Me.BackgroundImage = ImageResources.GetBitmap39()
+        Me.BackgroundImage = ImageResources.GetScanlogBackground()
         Me.ClientSize = New System.Drawing.Size(484, 312)
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.Button1)

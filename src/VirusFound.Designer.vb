@@ -95,7 +95,7 @@ Partial Class VirusFound
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Blue
-        Me.BackgroundImage = ImageResources.GetBitmap56()
+        Me.BackgroundImage = ImageResources.GetVirusFoundBackground()
         Me.ClientSize = New System.Drawing.Size(284, 181)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)

@@ -21,21 +21,21 @@ Public Class VirusFound
   End Sub
 
   Private Sub Label4_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.MouseEnter
-    Label4.Image = ImageResources.GetBitmap30()
+    Label4.Image = ImageResources.GetQuarantineHover()
   End Sub
   Private Sub Label4_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.MouseLeave
     Label4.Image = Nothing
   End Sub
 
   Private Sub Label5_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.MouseEnter
-    Label5.Image = ImageResources.GetBitmap17()
+    Label5.Image = ImageResources.GetDeleteHover()
   End Sub
   Private Sub Label5_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.MouseLeave
     Label5.Image = Nothing
   End Sub
 
   Private Sub Label6_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.MouseEnter
-    Label6.Image = ImageResources.GetBitmap25()
+    Label6.Image = ImageResources.GetIgnoreHover()
   End Sub
   Private Sub Label6_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.MouseLeave
     Label6.Image = Nothing
