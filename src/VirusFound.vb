@@ -47,18 +47,18 @@ Public Class VirusFound
     ' Label1 must hold at least 7 characters, or Substring throws.
     path = Label1.Text.Substring(7, Len(Label1.Text) - 7)
     threatProcess(path, True)
-    main.threatDetected()
+    main.showNextThreat()
   End Sub
 
   Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
     Me.Visible = False
     path = Label1.Text.Substring(7, Len(Label1.Text) - 7)
     threatProcess(path, False)
-    main.threatDetected()
+    main.showNextThreat()
   End Sub
   Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
     Me.Visible = False
-    main.threatDetected()
+    main.showNextThreat()
   End Sub
   ''' <summary>
   ''' With Quarantine True, the file is moved to Quarantine\&lt;encoded path&gt;.cke. If that name

@@ -38,7 +38,7 @@ Public Class main
             End If
         Next file
         Label1.Text = found & Global.WindowsApplication1.My.Resources.Resources.Found
-        threatDetected()
+        showNextThreat()
     End Sub
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Scanlog.Show()
@@ -46,7 +46,7 @@ Public Class main
     ''' <summary>
     ''' Shows the next queued detection in VirusFound; with none left it does nothing.
     ''' </summary>
-    Public Sub threatDetected()
+    Public Sub showNextThreat()
         If threats.Count = 0 Then
             Return
         End If

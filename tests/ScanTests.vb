@@ -9,7 +9,7 @@ Public Class ScanTests
         Assert.Equal("Test.Virus", MyProject.Forms.VirusFound.VirusName)
         Assert.Equal("File : " & Path.Combine(folder, "a.exe"), MyProject.Forms.VirusFound.Label1.Text)
         Assert.StartsWith("2", MyProject.Forms.main.Label1.Text)
-        MyProject.Forms.main.threatDetected()
+        MyProject.Forms.main.showNextThreat()
         Assert.Equal("File : " & Path.Combine(folder, "sub", "b.exe"), MyProject.Forms.VirusFound.Label1.Text)
     End Sub
 
